@@ -1,0 +1,27 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AddAccountAddersForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Component Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents bankAccountTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents mobileTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents faxTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents telephoneTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents addressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents enchoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents personalNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents nameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents saveButton As System.Windows.Forms.Button
+    Friend WithEvents closeButton As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,34 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AddExportControlSubjectNameForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents timeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents viewButton As System.Windows.Forms.Button
+    Friend WithEvents DeptComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ClassComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents StatComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents exitButton As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents saveButton As System.Windows.Forms.Button
+    Friend WithEvents DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents secondTimeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents secondDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents secondViewButton As System.Windows.Forms.Button
+    Friend WithEvents secondDeptComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents secondClassComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents secondStatComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents exportButton As System.Windows.Forms.Button
+End Class

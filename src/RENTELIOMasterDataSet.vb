@@ -1,0 +1,5 @@
+Partial Class RENTELIOMasterDataSet
+    Partial Public Class ToolsDataTable
+    End Class
+
+End Class

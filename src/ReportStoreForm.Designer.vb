@@ -1,0 +1,37 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ReportStoreForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents printButton As System.Windows.Forms.Button
+    Friend WithEvents closeButton As System.Windows.Forms.Button
+    Friend WithEvents toDateTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents dataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents calcTimer As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents reportTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents viewLabel As System.Windows.Forms.Label
+    Friend WithEvents rootNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents rootCodeTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents allRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents unZeroRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents fromdateTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents saveTimer As System.Windows.Forms.Timer
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents personKindComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents personTextBox As System.Windows.Forms.ComboBox
+    Friend WithEvents updateButton As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,9 @@
+Imports System.Data.SqlClient
+''' <summary>
+''' Joins the designer partial class, which supplies the Form base and controls.
+''' </summary>
+Public Class UpdateEmployeeBankAccountEnchoForm
+	Private sqlCommand As SqlCommand
+	Private adapter As SqlDataAdapter
+	Private dataSet As DataSet
+End Class
