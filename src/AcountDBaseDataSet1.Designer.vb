@@ -30,6 +30,11 @@ Partial Public Class AcountDBaseDataSet1
     Partial Public Class AccountReportRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     '''<summary>
@@ -48,6 +53,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -55,6 +64,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class AccountTreePreviewRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -74,6 +88,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -81,6 +99,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class BusAccountRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -100,6 +123,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -107,6 +134,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class ClassReportRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -126,6 +158,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -133,6 +169,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class EmployeeCutRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -152,6 +193,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -159,6 +204,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class EmployeeDeparturePermissionMissedDaysRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -178,6 +228,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -185,6 +239,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class EmployeeDescriptionRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -204,6 +263,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -211,6 +274,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class EmployeementDateRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -230,6 +298,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -237,6 +309,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class EmployeeS3Row
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -256,6 +333,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -263,6 +344,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class EmployeeTotalSalaryRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -282,6 +368,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -289,6 +379,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class Student41Row
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -308,6 +403,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -315,6 +414,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class StudentCardRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -334,6 +438,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -341,6 +449,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class StudentCountResultRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -360,6 +473,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -367,6 +484,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class StudentTotalDegreesRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -386,6 +508,10 @@ Partial Public Class AcountDBaseDataSet1
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -393,6 +519,11 @@ Partial Public Class AcountDBaseDataSet1
     '''</summary>
     Partial Public Class WantJobApplicationRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     

@@ -26,6 +26,10 @@ Partial Public Class Basma
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -33,6 +37,11 @@ Partial Public Class Basma
     '''</summary>
     Partial Public Class PayRollRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -52,6 +61,10 @@ Partial Public Class Basma
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -59,6 +72,11 @@ Partial Public Class Basma
     '''</summary>
     Partial Public Class EmployeeMissedDaysRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -78,6 +96,10 @@ Partial Public Class Basma
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -85,6 +107,11 @@ Partial Public Class Basma
     '''</summary>
     Partial Public Class PresenceRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -104,6 +131,10 @@ Partial Public Class Basma
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -111,6 +142,11 @@ Partial Public Class Basma
     '''</summary>
     Partial Public Class DepartureRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -130,6 +166,10 @@ Partial Public Class Basma
             Me.InitClass
             Me.EndInit
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+        End Sub
     End Class
     
     '''<summary>
@@ -137,6 +177,11 @@ Partial Public Class Basma
     '''</summary>
     Partial Public Class EmployeeSalaryRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     

@@ -16,6 +16,11 @@ Partial Public Class ControlDataSet
     Partial Public Class ControlPrepTotalRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     '''<summary>
@@ -24,6 +29,11 @@ Partial Public Class ControlDataSet
     Partial Public Class Control123TotalRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     '''<summary>
@@ -31,6 +41,11 @@ Partial Public Class ControlDataSet
     '''</summary>
     Partial Public Class Control456TotalRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     

@@ -24,6 +24,11 @@ Public Class DataSource
     '''</summary>
     Public Class AccountAddingRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -40,6 +45,11 @@ Public Class DataSource
     '''</summary>
     Public Class AccountBoxMoveRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -56,6 +66,11 @@ Public Class DataSource
     '''</summary>
     Public Class AccountConvertStockRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -72,6 +87,11 @@ Public Class DataSource
     '''</summary>
     Public Class AccountIncomeRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -88,6 +108,11 @@ Public Class DataSource
     '''</summary>
     Public Class AccountRemittanceRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -104,6 +129,11 @@ Public Class DataSource
     '''</summary>
     Public Class AccountUnderRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -120,6 +150,11 @@ Public Class DataSource
     '''</summary>
     Public Class ArchifeStudentMainRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -136,6 +171,11 @@ Public Class DataSource
     '''</summary>
     Public Class BooksRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -152,6 +192,11 @@ Public Class DataSource
     '''</summary>
     Public Class BusListRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -168,6 +213,11 @@ Public Class DataSource
     '''</summary>
     Public Class EmployeeCardsRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -184,6 +234,11 @@ Public Class DataSource
     '''</summary>
     Public Class EmployeeDegreeAccountRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -200,6 +255,11 @@ Public Class DataSource
     '''</summary>
     Public Class EmployeeGovernmentRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -216,6 +276,11 @@ Public Class DataSource
     '''</summary>
     Public Class EmployeementDateRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -232,6 +297,11 @@ Public Class DataSource
     '''</summary>
     Public Class EmployeeNamesRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -248,6 +318,11 @@ Public Class DataSource
     '''</summary>
     Public Class EmployeePresenceDaysRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -264,6 +339,11 @@ Public Class DataSource
     '''</summary>
     Public Class EmployeeS3Row
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -280,6 +360,11 @@ Public Class DataSource
     '''</summary>
     Public Class GovRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -296,6 +381,11 @@ Public Class DataSource
     '''</summary>
     Public Class InternetExcellanceRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -312,6 +402,11 @@ Public Class DataSource
     '''</summary>
     Public Class MoneyInOutRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -328,6 +423,11 @@ Public Class DataSource
     '''</summary>
     Public Class NationalityReportRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -344,6 +444,11 @@ Public Class DataSource
     '''</summary>
     Public Class NewEmployeeApplicationRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -360,6 +465,11 @@ Public Class DataSource
     '''</summary>
     Public Class OrderBusDataTabeRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -376,6 +486,11 @@ Public Class DataSource
     '''</summary>
     Public Class OrderDataTableRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -392,6 +507,11 @@ Public Class DataSource
     '''</summary>
     Public Class PayedItemsRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -408,6 +528,11 @@ Public Class DataSource
     '''</summary>
     Public Class ProposedIncreasementRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -424,6 +549,11 @@ Public Class DataSource
     '''</summary>
     Public Class RecordedReportRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -449,6 +579,11 @@ Public Class DataSource
     '''</summary>
     Public Class Report12MotabaRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -456,6 +591,11 @@ Public Class DataSource
     '''</summary>
     Public Class Report12Row
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -472,6 +612,11 @@ Public Class DataSource
     '''</summary>
     Public Class Report12SegelRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -488,6 +633,11 @@ Public Class DataSource
     '''</summary>
     Public Class Report12StudentDegreesRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -504,6 +654,11 @@ Public Class DataSource
     '''</summary>
     Public Class RequestStudentRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -520,6 +675,11 @@ Public Class DataSource
     '''</summary>
     Public Class SchoolAccountRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -536,6 +696,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentCardRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -552,6 +717,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentContactRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -568,6 +738,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentContractRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -584,6 +759,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentConversionRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -600,6 +780,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentFeeseBusPayedRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -616,6 +801,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentItemTotalRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -632,6 +822,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentKnowingReportRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -657,6 +852,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentMissedDaysReportRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -664,6 +864,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentMissedDaysRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -680,6 +885,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentPayedTableRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -696,6 +906,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentsCardsRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -712,6 +927,11 @@ Public Class DataSource
     '''</summary>
     Public Class StudentSchedulerRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -728,6 +948,11 @@ Public Class DataSource
     '''</summary>
     Public Class VisitorsRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     '''<summary>
@@ -744,6 +969,11 @@ Public Class DataSource
     '''</summary>
     Public Class WebHomeworkReviewRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
 End Class

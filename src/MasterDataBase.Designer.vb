@@ -28,6 +28,11 @@ Partial Public Class MasterDataBase
     Partial Public Class AccountReportRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -44,6 +49,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class ArchifeStudentMainRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -62,6 +72,11 @@ Partial Public Class MasterDataBase
     Partial Public Class BusAccountRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -78,6 +93,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class BusListRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -96,6 +116,11 @@ Partial Public Class MasterDataBase
     Partial Public Class ClassReportRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -112,6 +137,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class DataTable1Row
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -130,6 +160,11 @@ Partial Public Class MasterDataBase
     Partial Public Class GovRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -146,6 +181,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class HiddenRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -164,6 +204,11 @@ Partial Public Class MasterDataBase
     Partial Public Class NationalityReportRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -180,6 +225,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class OrderDataTableRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -198,6 +248,11 @@ Partial Public Class MasterDataBase
     Partial Public Class RecordedReportRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -214,6 +269,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class Report12KGRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -232,6 +292,11 @@ Partial Public Class MasterDataBase
     Partial Public Class Report12StudentDegreesRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -248,6 +313,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class SchoolAccountRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -266,6 +336,11 @@ Partial Public Class MasterDataBase
     Partial Public Class StudentCardRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -282,6 +357,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class StudentConversionRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -300,6 +380,11 @@ Partial Public Class MasterDataBase
     Partial Public Class StudentKnowingReportRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -316,6 +401,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class StudentMissedDayRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     
@@ -334,6 +424,11 @@ Partial Public Class MasterDataBase
     Partial Public Class StudentMissedDaysRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -351,6 +446,11 @@ Partial Public Class MasterDataBase
     Partial Public Class StudentPayedTableRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
     <Global.System.Serializable(),  _
@@ -367,6 +467,11 @@ Partial Public Class MasterDataBase
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class ToolsRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
     End Class
     

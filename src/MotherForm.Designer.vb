@@ -87,4 +87,53 @@ Partial Class MotherForm
     Friend WithEvents internetClassMarksMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents employee As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents employeeJobReportMenu As System.Windows.Forms.ToolStripMenuItem
+    'The main window shows the menu of the screens that have a layout: the Reports menu.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.تقاريرToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.reportNewStudentM = New System.Windows.Forms.ToolStripMenuItem()
+        Me.reportMoneyInOutTotalM = New System.Windows.Forms.ToolStripMenuItem()
+        Me.reportStudent41M = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.تقاريرToolStripMenuItem})
+        Me.MenuStrip1.Name = "MenuStrip1"
+        '
+        'تقاريرToolStripMenuItem
+        '
+        Me.تقاريرToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.reportNewStudentM, Me.reportMoneyInOutTotalM, Me.reportStudent41M})
+        Me.تقاريرToolStripMenuItem.Name = "تقاريرToolStripMenuItem"
+        Me.تقاريرToolStripMenuItem.Text = "تقارير"
+        '
+        'reportNewStudentM
+        '
+        Me.reportNewStudentM.Name = "reportNewStudentM"
+        Me.reportNewStudentM.Text = "รายชื่อนักเรียนใหม่"
+        '
+        'reportMoneyInOutTotalM
+        '
+        Me.reportMoneyInOutTotalM.Name = "reportMoneyInOutTotalM"
+        Me.reportMoneyInOutTotalM.Text = "สรุปยอดนำเข้า-ส่งออก ทั้งหมด"
+        '
+        'reportStudent41M
+        '
+        Me.reportStudent41M.Name = "reportStudent41M"
+        Me.reportStudent41M.Text = "รายชื่อนักเรียน"
+        '
+        'MotherForm
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "MotherForm"
+        Me.Text = "StudentManagement"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 End Class

@@ -44,4 +44,21 @@ Partial Public Class MotherForm
     ''' reset between menu actions.
     ''' </summary>
     Dim userClick As Boolean
+
+    Private Sub MotherForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The connection that reports use takes its string from the settings before the window shows.
+        connection.ConnectionString = My.Settings.AcountDBaseConnectionString
+    End Sub
+
+    Private Sub reportNewStudentM_Click(sender As Object, e As EventArgs) Handles reportNewStudentM.Click
+        ReportNewStudentForm.Show()
+    End Sub
+
+    Private Sub reportMoneyInOutTotalM_Click(sender As Object, e As EventArgs) Handles reportMoneyInOutTotalM.Click
+        ReportMoneyInOutTotalForm.Show()
+    End Sub
+
+    Private Sub reportStudent41M_Click(sender As Object, e As EventArgs) Handles reportStudent41M.Click
+        ReportStudent41Form.Show()
+    End Sub
 End Class

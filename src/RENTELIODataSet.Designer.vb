@@ -23,6 +23,11 @@ Partial Public Class RENTELIODataSet
     Partial Public Class ConnectedHistoryRow
         Inherits Global.System.Data.DataRow
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+        
     End Class
     
 End Class

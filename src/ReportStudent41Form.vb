@@ -51,8 +51,8 @@ Public Class ReportStudent41Form
             filter = SortText
         End If
 
-        If MySqlText <> "" Then
-            SqlText = "select sn, id, name, fname, sex, dob, bgroup, class, section, dept, exp, stat, paddress, pcontact, gname, gcontact from records where " & MySqlText
+        If filter <> "" Then
+            SqlText = "select sn, id, name, fname, sex, dob, bgroup, class, section, dept, exp, stat, paddress, pcontact, gname, gcontact from records where " & filter
         Else
             SqlText = "select sn, id, name, fname, sex, dob, bgroup, class, section, dept, exp, stat, paddress, pcontact, gname, gcontact from records "
         End If
@@ -72,7 +72,7 @@ Public Class ReportStudent41Form
             'Retrieving Records from Records Table to DataSet
             Layer.SqlModifier(SqlText)
 
-            sqlcommand = New SqlCommand(QuerySql, mainConnection)
+            sqlcommand = New SqlCommand(QuerySql, connection)
             adapter = New SqlDataAdapter(sqlcommand)
             dataSet = New DataSet
             adapter.Fill(dataSet, "records")
@@ -85,6 +85,12 @@ Public Class ReportStudent41Form
 #End Region
 
 #Region "DATA LOADING AND FORMATTING"
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        dataFromDb()
+        countRecord()
+        formatData()
+    End Sub
 
     Private Sub countRecord() 'Counting number of records retrieved
         Dim counter As Integer

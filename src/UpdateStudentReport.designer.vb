@@ -1,6 +1,10 @@
 Public Class UpdateStudentReport
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
+    Private ReportResourceName As String = "UpdateStudentReport.rpt"
+    Private NewGeneratorOnEveryPage As Boolean = True
+    Private ReportFullResourceName As String = "StudentManagement.UpdateStudentReport.rpt"
+
     Public Overrides Property ResourceName() As String
         Get
             Return CStr(Me.ReportResourceName)
