@@ -140,7 +140,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase16ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase16ConnectionString"),String)
@@ -151,7 +151,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase16ConnectionString1() As String
             Get
                 Return CType(Me("AcountDBase16ConnectionString1"),String)
@@ -162,7 +162,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase4ConnectionString1() As String
             Get
                 Return CType(Me("AcountDBase4ConnectionString1"),String)
@@ -173,7 +173,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase5ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase5ConnectionString"),String)
@@ -184,7 +184,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase5ConnectionString1() As String
             Get
                 Return CType(Me("AcountDBase5ConnectionString1"),String)
@@ -195,7 +195,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBaseConnectionString2() As String
             Get
                 Return CType(Me("AcountDBaseConnectionString2"),String)
@@ -206,7 +206,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBaseConnectionString1() As String
             Get
                 Return CType(Me("AcountDBaseConnectionString1"),String)
@@ -217,7 +217,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBaseConnectionString() As String
             Get
                 Return CType(Me("AcountDBaseConnectionString"),String)
@@ -228,7 +228,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase4ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase4ConnectionString"),String)
@@ -239,7 +239,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase000ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase000ConnectionString"),String)
@@ -250,7 +250,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase4ConnectionString2() As String
             Get
                 Return CType(Me("AcountDBase4ConnectionString2"),String)
@@ -261,7 +261,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase6ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase6ConnectionString"),String)
@@ -272,7 +272,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase7ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase7ConnectionString"),String)
@@ -283,7 +283,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase8ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase8ConnectionString"),String)
@@ -294,7 +294,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase8ConnectionString1() As String
             Get
                 Return CType(Me("AcountDBase8ConnectionString1"),String)
@@ -305,7 +305,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase8ConnectionString2() As String
             Get
                 Return CType(Me("AcountDBase8ConnectionString2"),String)
@@ -316,7 +316,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase8ConnectionString3() As String
             Get
                 Return CType(Me("AcountDBase8ConnectionString3"),String)
@@ -327,7 +327,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property RENTELIOConnectionString() As String
             Get
                 Return CType(Me("RENTELIOConnectionString"),String)
@@ -338,7 +338,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase10ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase10ConnectionString"),String)
@@ -349,7 +349,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase10ConnectionString1() As String
             Get
                 Return CType(Me("AcountDBase10ConnectionString1"),String)
@@ -360,7 +360,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase9ConnectionString1() As String
             Get
                 Return CType(Me("AcountDBase9ConnectionString1"),String)
@@ -371,7 +371,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property AcountDBase13ConnectionString() As String
             Get
                 Return CType(Me("AcountDBase13ConnectionString"),String)
@@ -382,7 +382,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbhost.example\sqlinstance;Initial Catalog=AcountDBase18;Persist Security "& _ 
-            "Info=True;User ID=sa;Password=<password>")>  _
+            "Info=True;Integrated Security=True")>  _
         Public ReadOnly Property Basma() As String
             Get
                 Return CType(Me("Basma"),String)
