@@ -104,18 +104,18 @@ Public Class ReportStudent41Form
 
     'Loading and formatting data in Gridview
     Private Sub formatData()
-        Dim rateCol, match_rateCol, pos_rateCol As DataGridViewColumn
+        Dim nameColumn, statusColumn, contactColumn As DataGridViewColumn
 
         Try
             ' Columns returns Nothing when no such column is bound, so the HeaderText lines below
             ' throw and the message box shows the error.
-            rateCol = DataGridView.Columns("name")
-            match_rateCol = DataGridView.Columns("stat")
-            pos_rateCol = DataGridView.Columns("pcontact")
+            nameColumn = DataGridView.Columns("name")
+            statusColumn = DataGridView.Columns("stat")
+            contactColumn = DataGridView.Columns("pcontact")
 
-            rateCol.HeaderText = "Name"
-            match_rateCol.HeaderText = "Status"
-            pos_rateCol.HeaderText = "Contact"
+            nameColumn.HeaderText = "Name"
+            statusColumn.HeaderText = "Status"
+            contactColumn.HeaderText = "Contact"
 
             DataGridView.BorderStyle = BorderStyle.None
 
@@ -130,7 +130,7 @@ Public Class ReportStudent41Form
     End Sub
 
     Private Sub reportAdrressTextBox_TextChanged(sender As Object, e As EventArgs) Handles reportAdrressTextBox.TextChanged
-        Dim x As Integer = 0
+        Dim nonDigits As Integer = 0
         ' Printing is turned off on every edit, so it stays enabled only while the current text
         ' passes the check below.
         printButton.Enabled = False
@@ -138,15 +138,15 @@ Public Class ReportStudent41Form
 
         For Each ch As Char In reportAdrressTextBox.Text
             If Not Char.IsDigit(ch) Then
-                x += 1
+                nonDigits += 1
             Else
-                x = x
+                nonDigits = nonDigits
             End If
         Next
 
         ' Only exactly six characters, all digits, pass: "240517" passes, while "24051" and
         ' "24a517" clear the label.
-        If (Trim(reportAdrressTextBox.Text) = "") OrElse (reportAdrressTextBox.Text.Length <> 6) OrElse (x <> 0) Then
+        If (Trim(reportAdrressTextBox.Text) = "") OrElse (reportAdrressTextBox.Text.Length <> 6) OrElse (nonDigits <> 0) Then
             codeTextBox.Text = ""
         Else
             ' The first two digits name the batch, so "240517" shows "Found : 24 Batch".
