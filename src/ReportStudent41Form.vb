@@ -139,8 +139,6 @@ Public Class ReportStudent41Form
         For Each ch As Char In reportAdrressTextBox.Text
             If Not Char.IsDigit(ch) Then
                 nonDigits += 1
-            Else
-                nonDigits = nonDigits
             End If
         Next
 
